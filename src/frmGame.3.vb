@@ -463,7 +463,7 @@ Partial Public Class frmGame
     End Sub
     Private Sub txtScoreToThrow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
-    Private Sub txtScoreToThrow_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtScoreToThrow_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtScoreToThrow.LostFocus
         ' Follows the same rule, with 501 as the fallback starting score.
         If IsNumeric(Me.txtScoreToThrow.Text) = False Then Me.txtScoreToThrow.Text = CStr(501)
     End Sub
