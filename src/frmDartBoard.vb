@@ -48,7 +48,7 @@ Public Class frmDartBoard
     ''' </summary>
     Private Sub sbMakeThePolygons1()
 
-        Dim gp As New Drawing2D.GraphicsPath
+        Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
         Dim pen As New Pen(System.Drawing.Color.Blue, 1)
 
@@ -420,6 +420,7 @@ Public Class frmDartBoard
         polygons.Add(gp)
         polygonNames.Add(gp, "S4")
 
+        pen.Dispose()
     End Sub
 
     ''' <summary>
@@ -428,7 +429,7 @@ Public Class frmDartBoard
     ''' </summary>
     Private Sub sbMakeThePolygons2()
 
-        Dim gp As New Drawing2D.GraphicsPath
+        Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
         Dim pen As New Pen(System.Drawing.Color.Blue, 1)
 
@@ -789,6 +790,7 @@ Public Class frmDartBoard
         polygonNames.Add(gp, "S15")
 
 
+        pen.Dispose()
     End Sub
 
 
@@ -797,7 +799,7 @@ Public Class frmDartBoard
     ''' </summary>
     Private Sub sbMakeThePolygons3()
 
-        Dim gp As New Drawing2D.GraphicsPath
+        Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
         Dim pen As New Pen(System.Drawing.Color.Blue, 1)
 
@@ -1165,6 +1167,7 @@ Public Class frmDartBoard
         polygons.Add(gp)
         polygonNames.Add(gp, "S19")
 
+        pen.Dispose()
     End Sub
 
     ''' <summary>
@@ -1172,7 +1175,7 @@ Public Class frmDartBoard
     ''' </summary>
     Private Sub sbMakeThePolygons4()
 
-        Dim gp As New Drawing2D.GraphicsPath
+        Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
         Dim pen As New Pen(System.Drawing.Color.Blue, 1)
         ReDim arPoints(12)
@@ -1529,6 +1532,7 @@ Public Class frmDartBoard
         polygons.Add(gp)
         polygonNames.Add(gp, "S11")
 
+        pen.Dispose()
     End Sub
 
     ''' <summary>
@@ -1537,7 +1541,7 @@ Public Class frmDartBoard
     ''' </summary>
     Private Sub sbMakeThePolygons5()
 
-        Dim gp As New Drawing2D.GraphicsPath
+        Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
         Dim pen As New Pen(System.Drawing.Color.Blue, 1)
         ReDim arPoints(12)
@@ -1967,6 +1971,7 @@ Public Class frmDartBoard
         gp.AddPolygon(arBullPoints)
         polygons.Add(gp)
         polygonNames.Add(gp, "B25")
+        pen.Dispose()
     End Sub
 
     ''' <summary>

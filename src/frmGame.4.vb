@@ -7,7 +7,7 @@ Partial Public Class frmGame
     ''' new paths are new keys, so every region is simply listed twice.
     ''' </summary>
     Private Sub sbMakeThePolygons1()
-        Dim myGraphicsPath As New Drawing2D.GraphicsPath
+        Dim myGraphicsPath As Drawing2D.GraphicsPath
         ' In VB, (12) is the upper bound, so this array holds 13 points, indices 0 to 12.
         ' AddPolygon always takes all 13. The array is reused for every region, so each block must
         ' overwrite every index, or stale points from the previous shape become extra vertices.
@@ -364,6 +364,7 @@ Partial Public Class frmGame
         myGraphicsPath.AddPolygon(myPoints)
         Me.polygons.Add(myGraphicsPath)
         Me.polygonNames.Add(myGraphicsPath, "S4")
+        myPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -372,7 +373,7 @@ Partial Public Class frmGame
     ''' only if it was added here or there.
     ''' </summary>
     Private Sub sbMakeThePolygons2()
-        Dim myGraphicsPath As New Drawing2D.GraphicsPath
+        Dim myGraphicsPath As Drawing2D.GraphicsPath
         Dim myPoints(12) As Point
 
         Dim myPen As New Pen(Color.Blue, 1)
@@ -700,6 +701,7 @@ Partial Public Class frmGame
         myGraphicsPath.AddPolygon(myPoints)
         Me.polygons.Add(myGraphicsPath)
         Me.polygonNames.Add(myGraphicsPath, "S15")
+        myPen.Dispose()
     End Sub
 
 End Class

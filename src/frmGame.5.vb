@@ -10,7 +10,7 @@ Partial Public Class frmGame
 	''' already exist before this runs. Otherwise the first Add fails with a NullReferenceException.
 	''' </summary>
 	Private Sub sbMakeThePolygons3()
-		Dim gp As GraphicsPath = New GraphicsPath
+		Dim gp As GraphicsPath
 		Dim pp As Point()
 		Dim myPen As Pen = New Pen(Color.Blue, 1)
 
@@ -551,13 +551,14 @@ Partial Public Class frmGame
 		gp.AddPolygon(pp)
 		polygons.Add(gp)
 		polygonNames.Add(gp, "S19")
+		myPen.Dispose()
 	End Sub
 	''' <summary>
 	''' Adds hit regions for numbers 7, 16, 8 and 11. It uses the same ring order, the same 13-point
 	''' buffer and the same precondition on polygons and polygonNames as sbMakeThePolygons3.
 	''' </summary>
 	Private Sub sbMakeThePolygons4()
-		Dim gp As GraphicsPath = New GraphicsPath
+		Dim gp As GraphicsPath
 		Dim pp As Point()
 		Dim myPen As Pen = New Pen(Color.Blue, 1)
 
@@ -1085,6 +1086,7 @@ Partial Public Class frmGame
 		' Last region built. Anything that walks polygons sees "S11" at the end of this method's
 		' additions.
 		polygonNames.Add(gp, "S11")
+		myPen.Dispose()
 	End Sub
 #End Region
 

@@ -13,7 +13,7 @@ Partial Public Class frmGame
     Private Sub sbMakeThePolygons5()
 
         Dim tempPoint2 As System.Drawing.Point()
-        Dim graphicsPath As New System.Drawing.Drawing2D.GraphicsPath
+        Dim graphicsPath As System.Drawing.Drawing2D.GraphicsPath
         Dim tempPoint As System.Drawing.Point()
         Dim myPen As New System.Drawing.Pen(System.Drawing.Color.Blue, 1)
 
@@ -646,6 +646,7 @@ Partial Public Class frmGame
         polygons.Add(graphicsPath)
         'set the value known as "B25" for the points of the outer bull
         polygonNames.Add(graphicsPath, "B25")
+        myPen.Dispose()
     End Sub
 
     ''' <summary>
