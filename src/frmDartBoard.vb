@@ -2021,9 +2021,10 @@ Public Class frmDartBoard
             End If
         ElseIf lastPolygon IsNot Nothing Then
             ' Clearing lastPolygon and repainting removes the old outline once the mouse is over
-            ' no region.
+            ' no region, and the emptied tooltip stops showing the old label.
             lastPolygon = Nothing
             picDartBoard.Refresh()
+            ToolTip1.SetToolTip(picDartBoard, "")
         End If
     End Sub
 
