@@ -761,7 +761,8 @@ Partial Public Class frmGame
     Private Sub sbDartThrown(ByVal sWhatPolygon As String)
         Dim iPoints As Integer
         Dim sFirst As String = Mid(sWhatPolygon, 1, 1)
-        sDLastDart = sFirst
+        ' A click with all three slots taken records no dart, so the last dart stays as it was.
+        If iCurDart <= 3 Then sDLastDart = sFirst
         If sFirst = "S" Then
             iPoints = CInt(Mid(sWhatPolygon, 2, Len(sWhatPolygon) - 1))
         ElseIf sFirst = "D" Then
@@ -780,9 +781,10 @@ Partial Public Class frmGame
         End If
 
         ' Each slot's label keeps that dart's score as text. sbUndoDart reads it back with CInt to
-        ' take the points off again.
+        ' take the points off again, and takes the letter kept in Tag back as the last dart.
         If iCurDart = 1 Then
             lblDart1Score.Text = iPoints.ToString()
+            lblDart1Score.Tag = sFirst
             lblDart1Score.Visible = True
             lblUndoDart1.Visible = True
             picDart1.Visible = True
@@ -793,6 +795,7 @@ Partial Public Class frmGame
             iCurDart = iCurDart + 1
         ElseIf iCurDart = 2 Then
             lblDart2Score.Text = iPoints.ToString()
+            lblDart2Score.Tag = sFirst
             lblDart2Score.Visible = True
             lblUndoDart2.Visible = True
             picDart2.Visible = True
@@ -826,8 +829,9 @@ Partial Public Class frmGame
     End Sub
     ''' <summary>
     ''' Undoing dart n also removes every later dart. It subtracts their label values from
-    ''' txtCurScore and sets iCurDart back to n, so the next click refills that slot. Example: 100
-    ''' followed by darts of 20, 5 and 1 gives 126, and undoing dart 2 takes off 5 + 1 to leave 120.
+    ''' txtCurScore and sets iCurDart back to n, so the next click refills that slot, and dart n - 1
+    ''' becomes the last dart again. Example: 100 followed by darts of 20, 5 and 1 gives 126, and
+    ''' undoing dart 2 takes off 5 + 1 to leave 120.
     ''' </summary>
     Private Sub sbUndoDart(ByVal iWhatDart As Integer)
         'this sub is used to undo the current dart that is thrown
@@ -851,6 +855,7 @@ Partial Public Class frmGame
             lblUndoDart3.Visible = False
 
             iCurDart = 1
+            sDLastDart = ""
         ElseIf iWhatDart = 2 Then
             'undo dart 2
             txtCurScore.Text = CStr(CInt(txtCurScore.Text) - (CInt(lblDart2Score.Text) + CInt(lblDart3Score.Text)))
@@ -867,6 +872,7 @@ Partial Public Class frmGame
             lblUndoDart3.Visible = False
 
             iCurDart = 2
+            sDLastDart = lblDart1Score.Tag
         ElseIf iWhatDart = 3 Then
             'undo dart 3
             txtCurScore.Text = CStr(CInt(txtCurScore.Text) - CInt(lblDart3Score.Text))
@@ -879,6 +885,7 @@ Partial Public Class frmGame
             lblUndoDart3.Visible = False
 
             iCurDart = 3
+            sDLastDart = lblDart2Score.Tag
         End If
     End Sub
 

@@ -109,6 +109,19 @@ Public Class frmGameTests
             Assert.False(frm.lblDart1Score.Visible Or frm.lblDart2Score.Visible Or frm.picDart1.Visible)
             Call sbMouse(frm.picDartBoard, "MouseDown", "S20")
             Assert.Equal("20", frm.lblDart1Score.Text)
+
+            ' With 24 left, D12 and a stray S1: undoing S1 leaves the double as the last dart.
+            Call sbRaise(frm.lblUndoDart1, "Click", EventArgs.Empty)
+            Call sbThrowTurn(frm, "T20", "T20", "T20")
+            Call sbThrowTurn(frm)
+            Call sbThrowTurn(frm, "T20", "T20", "T20")
+            Call sbThrowTurn(frm)
+            Call sbThrowTurn(frm, "T20", "T19")
+            Call sbThrowTurn(frm)
+            Call sbMouse(frm.picDartBoard, "MouseDown", "D12")
+            Call sbMouse(frm.picDartBoard, "MouseDown", "S1")
+            Call sbRaise(frm.lblUndoDart2, "Click", EventArgs.Empty)
+            Assert.Equal({"Leg won by " & frm.txtPlayer1.Text}, fnAnswerDialogs(Sub() frm.cmdAddScore.PerformClick()))
         End Using
     End Sub
 
@@ -173,6 +186,11 @@ Public Class frmGameTests
             Assert.Equal(frm.txtPlayer2.Text, frm.lblPlayerThrown.Text)
             Assert.Equal(2, frm.lstPlayer1.Items.Count)
             Assert.Equal("0", frm.txtLegsWonPlayer1.Text)
+            Call sbThrowTurn(frm)
+
+            ' A stray click on a double after the third dart records nothing: the treble stays last.
+            Assert.Empty(fnAnswerDialogs(Sub() Call sbThrowTurn(frm, "T19", "T20", "T8", "D20")))
+            Assert.Equal("141", frm.txtRemainPlayer1.Text)
         End Using
     End Sub
 
