@@ -464,8 +464,10 @@ Partial Public Class frmGame
     Private Sub txtScoreToThrow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     Private Sub txtScoreToThrow_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtScoreToThrow.LostFocus
-        ' Follows the same rule, with 501 as the fallback starting score.
+        ' Follows the same rule, with 501 as the fallback starting score. The reset routines
+        ' refill the remaining scores from iScoreToThrow, so it takes the box's value.
         If IsNumeric(Me.txtScoreToThrow.Text) = False Then Me.txtScoreToThrow.Text = CStr(501)
+        iScoreToThrow = CInt(Me.txtScoreToThrow.Text)
     End Sub
     Private Sub txtPlayer1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.lblPlayerThrown.Text = Me.txtPlayer1.Text

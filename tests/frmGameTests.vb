@@ -267,6 +267,12 @@ Public Class frmGameTests
             ' The next turn is scored against it.
             Call sbThrowTurn(frm, "T20")
             Assert.Equal("441", frm.txtRemainPlayer1.Text)
+
+            ' A new game starts from the score in the Game box.
+            frm.txtScoreToThrow.Text = "301"
+            Call sbRaise(frm.txtScoreToThrow, "LostFocus", EventArgs.Empty)
+            frm.cmdResetGame.PerformClick()
+            Assert.Equal({"301", "301"}, {frm.txtRemainPlayer1.Text, frm.txtRemainPlayer2.Text})
         End Using
     End Sub
 
