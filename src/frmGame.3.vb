@@ -102,11 +102,12 @@ Partial Public Class frmGame
 
         ' The starter alternates by legs played in the set: an odd total gives player 2 and an
         ' even total gives player 1. After 3 legs, for example, player 2 starts. The first branch
-        ' returns before the dart labels are reset.
+        ' resets the dart labels itself before it returns.
         If iLegsPlayer1 + iLegsPlayer2 = 1 Then
             'first leg ended, so start second
             Me.iCurPlayer = 2
             Me.lblPlayerThrown.Text = Me.txtPlayer2.Text
+            Call sbResetLBLDartScores()
             Exit Sub
         ElseIf (iLegsPlayer1 + iLegsPlayer2) Mod 2 = 0 Then
             iCurPlayer = 1
@@ -166,6 +167,8 @@ Partial Public Class frmGame
         iLegsPlayer2 = 0
         iSetsPlayer1 = 0
         iSetsPlayer2 = 0
+        ' The next game's highest outshot starts again from its first checkout.
+        iHighestOutshot = 0
 
         Me.lstPlayer1.Items.Clear()
         Me.lstPlayer2.Items.Clear()
