@@ -477,12 +477,13 @@ Partial Public Class frmGame
     End Sub
     Private Sub mnuQuit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuQuit.Click
         ' End stops the process at once, without the usual form closing events.
-        If MsgBox("Quit program?" & vbCrLf & "Please visit http://www.dartspage.example") = MsgBoxResult.Ok Then End
+        If MsgBox("Quit program?" & vbCrLf & "Please visit http://www.dartspage.example", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then End
     End Sub
     Private Sub mnuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAbout.Click
-        Dim fAbout As New frmAbout
+        Dim fAbout As frmAbout
         fAbout = New frmAbout
         fAbout.ShowDialog()
+        fAbout.Dispose()
     End Sub
     Private Sub txtPlayer1_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) _
      Handles txtPlayer1.GotFocus
