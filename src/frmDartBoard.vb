@@ -50,7 +50,6 @@ Public Class frmDartBoard
 
         Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
-        Dim pen As New Pen(System.Drawing.Color.Blue, 1)
 
         ' ReDim with upper bound 12 gives thirteen points, indices 0 to 12. Every region below
         ' sets all thirteen, because an entry left over from the previous region would otherwise
@@ -420,7 +419,6 @@ Public Class frmDartBoard
         polygons.Add(gp)
         polygonNames.Add(gp, "S4")
 
-        pen.Dispose()
     End Sub
 
     ''' <summary>
@@ -431,7 +429,6 @@ Public Class frmDartBoard
 
         Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
-        Dim pen As New Pen(System.Drawing.Color.Blue, 1)
 
         ReDim arPoints(12)
 
@@ -790,7 +787,6 @@ Public Class frmDartBoard
         polygonNames.Add(gp, "S15")
 
 
-        pen.Dispose()
     End Sub
 
 
@@ -801,7 +797,6 @@ Public Class frmDartBoard
 
         Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
-        Dim pen As New Pen(System.Drawing.Color.Blue, 1)
 
         ReDim arPoints(12)
 
@@ -1167,7 +1162,6 @@ Public Class frmDartBoard
         polygons.Add(gp)
         polygonNames.Add(gp, "S19")
 
-        pen.Dispose()
     End Sub
 
     ''' <summary>
@@ -1177,7 +1171,6 @@ Public Class frmDartBoard
 
         Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
-        Dim pen As New Pen(System.Drawing.Color.Blue, 1)
         ReDim arPoints(12)
 
         '------------------------------------------------ D7
@@ -1532,7 +1525,6 @@ Public Class frmDartBoard
         polygons.Add(gp)
         polygonNames.Add(gp, "S11")
 
-        pen.Dispose()
     End Sub
 
     ''' <summary>
@@ -1543,7 +1535,6 @@ Public Class frmDartBoard
 
         Dim gp As Drawing2D.GraphicsPath
         Dim arPoints() As Point
-        Dim pen As New Pen(System.Drawing.Color.Blue, 1)
         ReDim arPoints(12)
         ' The outer bull has fourteen corners, one more than arPoints holds. It therefore uses its
         ' own array, with indices 0 to 13.
@@ -1971,7 +1962,6 @@ Public Class frmDartBoard
         gp.AddPolygon(arBullPoints)
         polygons.Add(gp)
         polygonNames.Add(gp, "B25")
-        pen.Dispose()
     End Sub
 
     ''' <summary>

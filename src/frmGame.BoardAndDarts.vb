@@ -15,7 +15,6 @@ Partial Public Class frmGame
         Dim tempPoint2 As System.Drawing.Point()
         Dim graphicsPath As System.Drawing.Drawing2D.GraphicsPath
         Dim tempPoint As System.Drawing.Point()
-        Dim myPen As New System.Drawing.Pen(System.Drawing.Color.Blue, 1)
 
         ' ReDim takes upper indexes, giving 13 points here and 14 for the outer bull. Regions with
         ' fewer corners repeat a vertex to fill the slots. A repeated point adds a zero-length
@@ -646,7 +645,6 @@ Partial Public Class frmGame
         polygons.Add(graphicsPath)
         'set the value known as "B25" for the points of the outer bull
         polygonNames.Add(graphicsPath, "B25")
-        myPen.Dispose()
     End Sub
 
     ''' <summary>

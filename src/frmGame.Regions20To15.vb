@@ -13,7 +13,6 @@ Partial Public Class frmGame
         ' overwrite every index, or stale points from the previous shape become extra vertices.
         Dim myPoints(12) As Point
 
-        Dim myPen As New Pen(Color.Blue, 1)
 
         '===== D 20 Double 20
         myPoints(0).X = 269 : myPoints(0).Y = 77
@@ -364,7 +363,6 @@ Partial Public Class frmGame
         myGraphicsPath.AddPolygon(myPoints)
         Me.polygons.Add(myGraphicsPath)
         Me.polygonNames.Add(myGraphicsPath, "S4")
-        myPen.Dispose()
     End Sub
 
     ''' <summary>
@@ -376,7 +374,6 @@ Partial Public Class frmGame
         Dim myGraphicsPath As Drawing2D.GraphicsPath
         Dim myPoints(12) As Point
 
-        Dim myPen As New Pen(Color.Blue, 1)
 
         '===== D 13
         myPoints(0).X = 500 : myPoints(0).Y = 197
@@ -701,7 +698,6 @@ Partial Public Class frmGame
         myGraphicsPath.AddPolygon(myPoints)
         Me.polygons.Add(myGraphicsPath)
         Me.polygonNames.Add(myGraphicsPath, "S15")
-        myPen.Dispose()
     End Sub
 
 End Class

@@ -12,7 +12,6 @@ Partial Public Class frmGame
 	Private Sub sbMakeThePolygons3()
 		Dim gp As GraphicsPath
 		Dim pp As Point()
-		Dim myPen As Pen = New Pen(Color.Blue, 1)
 
 		' One 13-point buffer (indexes 0 to 12) is reused for every region. Every shape must be
 		' written as exactly 13 points. Shapes with fewer corners repeat a point to fill the
@@ -551,7 +550,6 @@ Partial Public Class frmGame
 		gp.AddPolygon(pp)
 		polygons.Add(gp)
 		polygonNames.Add(gp, "S19")
-		myPen.Dispose()
 	End Sub
 	''' <summary>
 	''' Adds hit regions for numbers 7, 16, 8 and 11. It uses the same ring order, the same 13-point
@@ -560,7 +558,6 @@ Partial Public Class frmGame
 	Private Sub sbMakeThePolygons4()
 		Dim gp As GraphicsPath
 		Dim pp As Point()
-		Dim myPen As Pen = New Pen(Color.Blue, 1)
 
 		pp = New Point(12) {}
 		pp(0).X = 194
@@ -1086,7 +1083,6 @@ Partial Public Class frmGame
 		' Last region built. Anything that walks polygons sees "S11" at the end of this method's
 		' additions.
 		polygonNames.Add(gp, "S11")
-		myPen.Dispose()
 	End Sub
 #End Region
 
