@@ -36,11 +36,7 @@ Public Class frmDartBoard
     ''' </summary>
     Dim lastPolygon As Drawing2D.GraphicsPath = Nothing
     Dim iTel As Int32 = 0
-    ''' <summary>
-    ''' Declared As Object, so the SetToolTip call in picDartBoard_MouseMove is resolved at run time
-    ''' instead of being checked when compiling.
-    ''' </summary>
-    Dim ToolTip1 As Object = New ToolTip
+    Dim ToolTip1 As ToolTip = New ToolTip
     ''' <summary>
     ''' Adds the regions of 20, 1, 18 and 4, the first four numbers going clockwise from the top of
     ''' the board. Each number gets, in this order, its double, the single area between double and

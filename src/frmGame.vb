@@ -57,11 +57,7 @@ Partial Public Class frmGame
     ''' </summary>
     Dim lastPolygon As GraphicsPath = Nothing
     Dim iTel As Integer = 0
-    ''' <summary>
-    ''' Declared As Object, so member calls on this tooltip are late-bound and are checked only
-    ''' at run time, not at compile time.
-    ''' </summary>
-    Dim ToolTip1 As Object = New ToolTip
+    Dim ToolTip1 As ToolTip = New ToolTip
     ''' <summary>
     ''' Default starting total for a leg, paired with the txtScoreToThrow box.
     ''' </summary>
