@@ -5,8 +5,8 @@
 Public Class frmDartBoard
 
     ''' <summary>
-    ''' This only builds the controls. The outlines are built in Form1_Load, so until Load has run
-    ''' the list is empty and every position counts as outside the board.
+    ''' This only builds the controls. The outlines are built in frmDartBoard_Load, so until Load
+    ''' has run the list is empty and every position counts as outside the board.
     ''' </summary>
     Public Sub New()
         MyBase.New()
@@ -1965,7 +1965,7 @@ Public Class frmDartBoard
     ''' wins where outlines overlap. Any overlap between a segment and the bull goes to the segment,
     ''' since the bulls are added last.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDartBoard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' TextBox2 is hidden. This only clears the text set in the designer.
         TextBox2.Text = ""
 

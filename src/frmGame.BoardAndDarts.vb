@@ -1,7 +1,7 @@
 Partial Public Class frmGame
     Inherits System.Windows.Forms.Form
 
-#Region "Dart Board something"
+#Region " Dart board "
 
     ''' <summary>
     ''' Builds the clickable regions of the board picture with their names. polygons and
@@ -701,17 +701,17 @@ Partial Public Class frmGame
     ''' isn't a whole number makes CInt throw.
     ''' </summary>
     Private Function fnGivePointsForPolygon(ByVal sWhatPolygon As String) As Integer
-        Dim ifirst As String = Mid(sWhatPolygon, 1, 1)
+        Dim sFirst As String = Mid(sWhatPolygon, 1, 1)
         'S14
-        If ifirst = "S" Then
+        If sFirst = "S" Then
             ' Mid from position 2 with length Len - 1 is everything after the letter, e.g. "D12"
             ' gives "12".
             Return CInt(Mid(sWhatPolygon, 2, Len(sWhatPolygon) - 1))
-        ElseIf ifirst = "D" Then
+        ElseIf sFirst = "D" Then
             Return CInt(Mid(sWhatPolygon, 2, Len(sWhatPolygon) - 1)) * 2
-        ElseIf ifirst = "T" Then
+        ElseIf sFirst = "T" Then
             Return CInt(Mid(sWhatPolygon, 2, Len(sWhatPolygon) - 1)) * 3
-        ElseIf ifirst = "B" Then
+        ElseIf sFirst = "B" Then
             Return CInt(Mid(sWhatPolygon, 2, Len(sWhatPolygon) - 1))
         End If
     End Function
