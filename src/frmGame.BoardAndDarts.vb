@@ -787,9 +787,8 @@ Partial Public Class frmGame
             lblUndoDart1.Visible = True
             picDart1.Visible = True
             ' Adds the dart to the running total, e.g. "100" plus T14 (42) gives "142".
-            ' txtCurScore must hold a whole number or CInt throws. Integer plus Double gives a
-            ' Double, which CStr turns back into text.
-            txtCurScore.Text = CStr(CInt(txtCurScore.Text) + CDbl(iPoints.ToString()))
+            ' txtCurScore must hold a whole number or CInt throws.
+            txtCurScore.Text = CStr(CInt(txtCurScore.Text) + iPoints)
             iCurDart = iCurDart + 1
         ElseIf iCurDart = 2 Then
             lblDart2Score.Text = iPoints.ToString()
@@ -797,14 +796,14 @@ Partial Public Class frmGame
             lblDart2Score.Visible = True
             lblUndoDart2.Visible = True
             picDart2.Visible = True
-            txtCurScore.Text = CStr(CInt(txtCurScore.Text) + CDbl(iPoints.ToString()))
+            txtCurScore.Text = CStr(CInt(txtCurScore.Text) + iPoints)
             iCurDart = iCurDart + 1
         ElseIf iCurDart = 3 Then
             lblDart3Score.Text = iPoints.ToString()
             lblDart3Score.Visible = True
             lblUndoDart3.Visible = True
             picDart3.Visible = True
-            txtCurScore.Text = CStr(CInt(txtCurScore.Text) + CDbl(iPoints.ToString()))
+            txtCurScore.Text = CStr(CInt(txtCurScore.Text) + iPoints)
             iCurDart = iCurDart + 1
         End If
     End Sub
@@ -893,17 +892,15 @@ Partial Public Class frmGame
     ''' </summary>
     Private Sub txtBestOfLegs_LostFocus1(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBestOfLegs.LostFocus
         If Not IsNumeric(txtBestOfLegs.Text) Then
-            ' The Integer 3 is converted implicitly to the text "3".
-            txtBestOfLegs.Text = 3
+            txtBestOfLegs.Text = "3"
             Exit Sub
         End If
         ' Parity is checked on CInt's result. Decimals are rounded first, so "4.6" tests as 5.
         ' Negative odd numbers give -1 and pass. A number beyond Integer range makes CInt throw.
-        Dim iTest As Integer = CInt(txtBestOfLegs.Text) Mod 2
-        If iTest = 0 Then
+        If CInt(txtBestOfLegs.Text) Mod 2 = 0 Then
             ' An odd count makes (n + 1) / 2 a clear majority, e.g. best of 5 is won with 3.
             MsgBox("hallo The value for Best Of Legs must be an ODD VALUE!" & vbCrLf & vbCrLf & "For example: 3 (Two out of 3)" & vbCrLf & "Which means that if a player won 2 legs, then he won that set.")
-            txtBestOfLegs.Text = 3
+            txtBestOfLegs.Text = "3"
         End If
     End Sub
 
@@ -917,13 +914,12 @@ Partial Public Class frmGame
     ''' </summary>
     Private Sub txtBestOfSets_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBestOfSets.LostFocus
         If Not IsNumeric(txtBestOfSets.Text) Then
-            txtBestOfSets.Text = 3
+            txtBestOfSets.Text = "3"
             Exit Sub
         End If
-        Dim iTest As Integer = CInt(txtBestOfSets.Text) Mod 2
-        If iTest = 0 Then
+        If CInt(txtBestOfSets.Text) Mod 2 = 0 Then
             MsgBox("hallo The value for Best Of Sets must be an ODD VALUE!" & vbCrLf & vbCrLf & "For example: 3 (Two out of 3)" & vbCrLf & "Which means that if a player won 2 sets, then he won.")
-            txtBestOfSets.Text = 3
+            txtBestOfSets.Text = "3"
         End If
     End Sub
 

@@ -95,10 +95,10 @@ Partial Public Class frmGame
         Me.txtRemainPlayer1.Text = CStr(Me.iScoreToThrow)
         Me.txtRemainPlayer2.Text = CStr(Me.iScoreToThrow)
 
-        Me.txtAveragePlayer1.Text = CStr(0)
-        Me.txtAveragePlayer2.Text = CStr(0)
+        Me.txtAveragePlayer1.Text = "0"
+        Me.txtAveragePlayer2.Text = "0"
 
-        Me.txtCurScore.Text = CStr(0)
+        Me.txtCurScore.Text = "0"
 
         ' The starter alternates by legs played in the set: an odd total gives player 2 and an
         ' even total gives player 1. After 3 legs, for example, player 2 starts. The first branch
@@ -122,8 +122,8 @@ Partial Public Class frmGame
         Me.txtSetsWonPlayer1.Text = Me.iSetsPlayer1.ToString
         Me.txtSetsWonPlayer2.Text = Me.iSetsPlayer2.ToString
 
-        Me.txtLegsWonPlayer1.Text = CStr(0)
-        Me.txtLegsWonPlayer2.Text = CStr(0)
+        Me.txtLegsWonPlayer1.Text = "0"
+        Me.txtLegsWonPlayer2.Text = "0"
 
         iLegsPlayer1 = 0
         iLegsPlayer2 = 0
@@ -134,10 +134,10 @@ Partial Public Class frmGame
         Me.txtRemainPlayer1.Text = CStr(Me.iScoreToThrow)
         Me.txtRemainPlayer2.Text = CStr(Me.iScoreToThrow)
 
-        Me.txtAveragePlayer1.Text = CStr(0)
-        Me.txtAveragePlayer2.Text = CStr(0)
+        Me.txtAveragePlayer1.Text = "0"
+        Me.txtAveragePlayer2.Text = "0"
 
-        Me.txtCurScore.Text = CStr(0)
+        Me.txtCurScore.Text = "0"
 
         ' Every new set starts with player 1, whoever started the last leg.
         iCurPlayer = 1
@@ -158,10 +158,10 @@ Partial Public Class frmGame
         'average player 1 en 2
         'list player 1 en 2
         '--------------------------------------------------------------------------------
-        Me.txtLegsWonPlayer1.Text = CStr(0)
-        Me.txtLegsWonPlayer2.Text = CStr(0)
-        Me.txtSetsWonPlayer1.Text = CStr(0)
-        Me.txtSetsWonPlayer2.Text = CStr(0)
+        Me.txtLegsWonPlayer1.Text = "0"
+        Me.txtLegsWonPlayer2.Text = "0"
+        Me.txtSetsWonPlayer1.Text = "0"
+        Me.txtSetsWonPlayer2.Text = "0"
 
         iLegsPlayer1 = 0
         iLegsPlayer2 = 0
@@ -176,9 +176,9 @@ Partial Public Class frmGame
         Me.txtRemainPlayer1.Text = CStr(Me.iScoreToThrow)
         Me.txtRemainPlayer2.Text = CStr(Me.iScoreToThrow)
 
-        Me.txtAveragePlayer1.Text = CStr(0)
-        Me.txtAveragePlayer2.Text = CStr(0)
-        Me.txtCurScore.Text = CStr(0)
+        Me.txtAveragePlayer1.Text = "0"
+        Me.txtAveragePlayer2.Text = "0"
+        Me.txtCurScore.Text = "0"
 
         Me.iCurPlayer = 1
         Me.lblPlayerThrown.Text = Me.txtPlayer1.Text
@@ -444,7 +444,7 @@ Partial Public Class frmGame
             ' The remaining score is taken from the txtScoreToThrow box, while the reset routines
             ' refill from iScoreToThrow.
             Me.txtRemainPlayer1.Text = (CInt(Me.txtScoreToThrow.Text) - iTotalnow).ToString
-            Me.txtAveragePlayer1.Text = Format(CType(iTotalnow / icounts, Decimal), "###0.00").ToString
+            Me.txtAveragePlayer1.Text = Format(CType(iTotalnow / icounts, Decimal), "###0.00")
 
         Else
             '--------------------------------------------------------------------------------
@@ -455,21 +455,21 @@ Partial Public Class frmGame
             Next
 
             Me.txtRemainPlayer2.Text = (CInt(Me.txtScoreToThrow.Text) - iTotalnow).ToString
-            Me.txtAveragePlayer2.Text = Format(CType(iTotalnow / icounts, Decimal), "###0.00").ToString
+            Me.txtAveragePlayer2.Text = Format(CType(iTotalnow / icounts, Decimal), "###0.00")
         End If
     End Sub
     Private Sub txtBestOfLegs_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     Private Sub txtBestOfLegs_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Only non-numeric text is replaced; numbers such as 0 or negatives are kept.
-        If IsNumeric(Me.txtBestOfLegs.Text) = False Then Me.txtBestOfLegs.Text = CStr(2)
+        If IsNumeric(Me.txtBestOfLegs.Text) = False Then Me.txtBestOfLegs.Text = "2"
     End Sub
     Private Sub txtScoreToThrow_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
     Private Sub txtScoreToThrow_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtScoreToThrow.LostFocus
         ' Follows the same rule, with 501 as the fallback starting score. The reset routines
         ' refill the remaining scores from iScoreToThrow, so it takes the box's value.
-        If IsNumeric(Me.txtScoreToThrow.Text) = False Then Me.txtScoreToThrow.Text = CStr(501)
+        If IsNumeric(Me.txtScoreToThrow.Text) = False Then Me.txtScoreToThrow.Text = "501"
         iScoreToThrow = CInt(Me.txtScoreToThrow.Text)
     End Sub
     Private Sub txtPlayer1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
