@@ -9,7 +9,7 @@ Module mdlMain
     Public iVersionMajor As Integer
     Public iVersionMinor As Integer
     Public iVersionRevision As Integer
-    Public frmStart As New frmGame
+    Public frmStart As frmGame
     <STAThread()> _
     Sub Main()
         strAppTitle = "DartsWare Lite by Example Studio"
