@@ -197,23 +197,23 @@ Partial Public Class frmGame
         'sDLastDart = "D" = during the called function, we encounterd a D
         '                   for last dart
         'get the best of legs
-        iLegsToWin = CInt(Me.txtBestOfLegs.Text) : iSetsToWin = CInt(Me.txtBestOfSets.Text)
+        iBestOfLegs = CInt(Me.txtBestOfLegs.Text) : iBestOfSets = CInt(Me.txtBestOfSets.Text)
 
         ' Both best-of boxes go through CInt before the score is checked, so they must hold
         ' numbers whenever OK or Enter submits a turn.
-        If iLegsToWin > 1 Then
+        If iBestOfLegs > 1 Then
             ' The "/" here divides as floating point and CInt rounds halves to even, so best of 5
             ' gives 4/2+1 = 3 legs, best of 4 gives 2.5, rounded to 2, and best of 6 gives 3.5,
             ' rounded to 4. A value of 1 or less means a single leg wins the set.
-            iRealLegsToWin = CInt(((iLegsToWin - 1) / 2) + 1)
+            iRealLegsToWin = CInt(((iBestOfLegs - 1) / 2) + 1)
         Else
             iRealLegsToWin = 1
         End If
 
-        If iSetsToWin > 1 Then
+        If iBestOfSets > 1 Then
             ' Sets use the same rounding: best of 3 needs 2 sets, and best of 2 gives 1.5, rounded
             ' to 2.
-            iRealSetsToWin = CInt(((iSetsToWin - 1) / 2) + 1)
+            iRealSetsToWin = CInt(((iBestOfSets - 1) / 2) + 1)
         Else
             iRealSetsToWin = 1
         End If

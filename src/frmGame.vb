@@ -66,8 +66,8 @@ Partial Public Class frmGame
     ''' These defaults pair a best-of count of 3 with 2 wins needed. Change each pair together
     ''' so they stay consistent.
     ''' </summary>
-    Dim iLegsToWin As Integer = 3
-    Dim iSetsToWin As Integer = 3
+    Dim iBestOfLegs As Integer = 3
+    Dim iBestOfSets As Integer = 3
     Dim iRealLegsToWin As Integer = 2
     Dim iRealSetsToWin As Integer = 2
     ''' <summary>
